@@ -18,7 +18,7 @@ Module SendEmail
 
         SMTP.Port = SMTPPort
         SMTP.Host = SMTPServerAddress
-        SMTP.EnableSsl = True
+        SMTP.EnableSsl = SSLFlag
 
         Message.To.Add(EmailTo)
         Message.From = New System.Net.Mail.MailAddress(EmailFromAddress)

@@ -97,7 +97,7 @@ Public Class frmEmailServerSetup
         If tbEmailToAddress.Text = "" Then
             lbStatus.Text = "Error - Sending Email - Please Check To Address"
         Else
-            If StationAlert.SendEmail.SendEmailViaServer("This is a test of the notification feature provided by " & My.Application.Info.ProductName, tbEmailToAddress.Text, My.Settings.EmailPassword, My.Settings.EMailUserName, "", My.Settings.EmailFromAddress, My.Settings.SMTPServerAddress, My.Settings.SMTPPort, My.Settings.SSLFlag, My.Application.Info.ProductName & " Notification Test") Then
+            If StationAlert.SendEmail.SendEmailViaServer("This is a test of the notification feature provided by " & My.Application.Info.ProductName, tbEmailToAddress.Text, My.Settings.EmailPassword, My.Settings.EMailUserName, "", My.Settings.EmailFromAddress, My.Settings.SMTPServerAddress, My.Settings.SMTPPort, My.Settings.SSLFlag, My.Application.Info.ProductName & " Notification Test").Equals(True) Then
                 lbStatus.Text = "Email Was sent"
             Else
                 lbStatus.Text = "Error - Sending Email - Please Check Even Log"

@@ -6,6 +6,8 @@ Public Class frmOptions
         My.Settings.WaveFile = cbWaveFile.SelectedItem.ToString
         My.Settings.EnabledSound = cbEnableSound.Checked
         My.Settings.EnableEmail = cbEnableEmail.Checked
+        My.Settings.EnableReplay1 = cbEnableRelay1.Checked
+        My.Settings.eNableReplay2 = cbEnableRelay2.Checked
         My.Settings.Save()
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
@@ -57,6 +59,8 @@ Public Class frmOptions
         End If
         cbEnableSound.Checked = My.Settings.EnabledSound
         cbEnableEmail.Checked = My.Settings.EnableEmail
+        cbEnableRelay1.Checked = My.Settings.EnableReplay1
+        cbEnableRelay2.Checked = My.Settings.eNableReplay2
 
 
     End Sub

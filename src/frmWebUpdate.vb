@@ -111,4 +111,11 @@ Public Class frmWebUpdate
     Private Sub cmdUpdateCore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdateCore.Click
         Process.Start("http://updates.example/")
     End Sub
+
+    Private Sub cmdUpdateSMSProviders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdateSMSProviders.Click
+        Dim doc As New XmlDocument()
+        doc.Load("http://updates.example/StationAlert/SMSProviders.xml")
+        doc.Save(My.Application.Info.DirectoryPath + "\Email\SMSProviders.xml")
+        CheckSMSForUpdates()
+    End Sub
 End Class
