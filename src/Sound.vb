@@ -7,7 +7,7 @@ Module Sound
         Try
             ' Read here, so that a missing file is caught and logged rather than failing in the
             ' background player.
-            My.Computer.Audio.Play(My.Computer.FileSystem.ReadAllBytes(My.Application.Info.DirectoryPath & "\" & WaveFile), AudioPlayMode.Background)
+            My.Computer.Audio.Play(New IO.MemoryStream(My.Computer.FileSystem.ReadAllBytes(My.Application.Info.DirectoryPath & "\" & WaveFile)), AudioPlayMode.Background)
         Catch ex As Exception
             My.Application.Log.WriteEntry(ex.ToString, TraceEventType.Error, 69)
         End Try
