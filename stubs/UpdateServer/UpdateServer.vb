@@ -30,9 +30,16 @@ Public Module UpdateServer
     End Function
 
     Private Sub Serve(ByVal listener As TcpListener, ByVal folder As String)
-        Do While listener.Server.IsBound
+        Do
+            Dim client As TcpClient
             Try
-                Using client As TcpClient = listener.AcceptTcpClient(), stream As NetworkStream = client.GetStream()
+                client = listener.AcceptTcpClient()
+            Catch ex As Exception
+                Exit Do ' Stop() ends the loop.
+            End Try
+            Try
+                Using client
+                    Dim stream As NetworkStream = client.GetStream()
                     Dim reader As New StreamReader(stream)
                     ' "GET http://updates.example/StationAlert/Version.xml HTTP/1.1" through a proxy,
                     ' "GET /StationAlert/Version.xml HTTP/1.1" when asked directly.
@@ -48,7 +55,7 @@ Public Module UpdateServer
                     stream.Write(body, 0, body.Length)
                 End Using
             Catch ex As Exception
-                ' Stop() ends the loop; a dropped connection ends only itself.
+                ' A dropped connection ends only itself.
             End Try
         Loop
     End Sub
