@@ -8,14 +8,6 @@ Public Class EmailTests
         My.Settings.EnableEmail = True
     End Sub
 
-    ''' <summary>Opens Options, presses button and runs act on the dialog of type T that it shows.</summary>
-    Private Sub FromOptions(Of T As Form)(ByVal button As Func(Of frmOptions, Button), ByVal act As Action(Of T))
-        Using options As New frmOptions
-            options.Show()
-            Answer(Of T)(Sub() button(options).PerformClick(), act)
-        End Using
-    End Sub
-
     Private Function FreePort() As Integer
         Dim probe As New TcpListener(IPAddress.Loopback, 0)
         probe.Start()

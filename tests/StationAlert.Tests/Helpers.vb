@@ -14,6 +14,14 @@ Module Helpers
         Assert.Equal(1, Answered(click, Function(f) TypeOf f Is T, Sub(f) act(CType(f, T))))
     End Sub
 
+    ''' <summary>Opens Options, presses button and runs act on the dialog of type T that it shows.</summary>
+    Public Sub FromOptions(Of T As Form)(ByVal button As Func(Of frmOptions, Button), ByVal act As Action(Of T))
+        Using options As New frmOptions
+            options.Show()
+            Answer(Of T)(Sub() button(options).PerformClick(), act)
+        End Using
+    End Sub
+
     ''' <summary>Runs click and returns how many message boxes it showed, closing each.</summary>
     Public Function MessageBoxes(ByVal click As Action) As Integer
         Return Answered(click, Function(f) f.GetType().Name = "MessageBoxForm", Sub(f) f.Close())

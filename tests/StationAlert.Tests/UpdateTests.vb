@@ -53,14 +53,11 @@ Public Class UpdateTests
             WithUpdateServer(NewerWeb, Sub() Assert.Equal(New Object() {"1.1.0.0", "1.1.0.0", False}, CheckForUpdates(Sub(f) f.cmdUpdateSMSProviders.PerformClick()).Skip(3).ToArray()))
             Dim providers As String() = Nothing
             My.Settings.EnableEmail = True
-            Using options As New frmOptions
-                options.Show()
-                Answer(Of frmEmailRecipients)(AddressOf options.cmdRecipients.PerformClick,
-                                              Sub(f)
-                                                  providers = f.cbSMSProviders.Items.Cast(Of Object).Select(Function(p) p.ToString()).ToArray()
-                                                  f.Cancel_Button.PerformClick()
-                                              End Sub)
-            End Using
+            FromOptions(Of frmEmailRecipients)(Function(o) o.cmdRecipients,
+                                               Sub(f)
+                                                   providers = f.cbSMSProviders.Items.Cast(Of Object).Select(Function(p) p.ToString()).ToArray()
+                                                   f.Cancel_Button.PerformClick()
+                                               End Sub)
             Assert.Contains("Cricket", providers)
         Finally
             File.WriteAllText(LocalProviders, shipped)
