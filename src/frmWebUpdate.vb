@@ -59,11 +59,10 @@ Public Class frmWebUpdate
         'General file system initiation
         Dim doc As XmlDocument
         doc = New XmlDocument()
-        ' Load sits outside the Try, so a missing file or unreachable URL throws to the caller
-        ' instead of returning "Error".
-        doc.Load(XMLLocation)
 
         Try
+            ' A missing file or unreachable URL throws here, and the Catch returns "Error".
+            doc.Load(XMLLocation)
             ' Only the first Release element is read. A missing root or child element throws a
             ' NullReferenceException, which the Catch turns into "Error".
             For Each node As XmlNode In doc("SMSProviders")
@@ -114,7 +113,13 @@ Public Class frmWebUpdate
 
     Private Sub cmdUpdateSMSProviders_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdateSMSProviders.Click
         Dim doc As New XmlDocument()
-        doc.Load("http://updates.example/StationAlert/SMSProviders.xml")
+        Try
+            doc.Load("http://updates.example/StationAlert/SMSProviders.xml")
+        Catch ex As Exception
+            ' Without the web list, the local one stays as it is.
+            My.Application.Log.WriteEntry(ex.ToString, TraceEventType.Error, 69)
+            Exit Sub
+        End Try
         doc.Save(My.Application.Info.DirectoryPath + "\Email\SMSProviders.xml")
         CheckSMSForUpdates()
     End Sub

@@ -1,19 +1,11 @@
-Imports System.Net
 Imports System.Net.Sockets
 
 Public Class EmailTests
 
     Public Sub New()
-        My.Settings.Reset()
+        ResetProgram()
         My.Settings.EnableEmail = True
     End Sub
-
-    Private Function FreePort() As Integer
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        FreePort = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
-    End Function
 
     <Fact>
     Public Sub ServerSetupShowsTheStoredServerFillsPresetsAndOkSaves()

@@ -8,6 +8,16 @@ Module Helpers
     Public ReadOnly ProgramFolder As String = Path.GetDirectoryName(GetType(frmMain).Assembly.Location)
 
     ''' <summary>
+    ''' Resets the settings and points My.Application.Info at StationAlert.exe, as when the program
+    ''' runs: the tests run in the runner's own AppDomain (-appdomains denied), whose entry assembly,
+    ''' which Info would follow, is the runner.
+    ''' </summary>
+    Public Sub ResetProgram()
+        GetType(ApplicationServices.ApplicationBase).GetField("m_AssemblyInfo", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(My.Application, New ApplicationServices.AssemblyInfo(GetType(frmMain).Assembly))
+        My.Settings.Reset()
+    End Sub
+
+    ''' <summary>
     ''' Runs click, then act on the dialog of type T that it shows; act must close it.
     ''' </summary>
     Public Sub Answer(Of T As Form)(ByVal click As Action, ByVal act As Action(Of T))
@@ -45,6 +55,14 @@ Module Helpers
             timer.Stop()
         End Try
         Return seen.Count
+    End Function
+
+    ''' <summary>A port on 127.0.0.1 where nothing listens.</summary>
+    Public Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
     End Function
 
     ''' <summary>

@@ -5,7 +5,7 @@ Public Class OptionsTests
     Private Const RunKey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Run"
 
     Public Sub New()
-        My.Settings.Reset()
+        ResetProgram()
     End Sub
 
     <Fact>

@@ -3,7 +3,7 @@ Imports System.Reflection
 Public Class StartTests
 
     Public Sub New()
-        My.Settings.Reset()
+        ResetProgram()
     End Sub
 
     <Fact>

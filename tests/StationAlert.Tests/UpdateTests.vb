@@ -5,7 +5,7 @@ Public Class UpdateTests
     Private ReadOnly LocalProviders As String = Path.Combine(ProgramFolder, "Email", "SMSProviders.xml")
 
     Public Sub New()
-        My.Settings.Reset()
+        ResetProgram()
     End Sub
 
     ''' <summary>Opens Check For Updates from the main window and reads its version rows.</summary>
@@ -44,6 +44,14 @@ Public Class UpdateTests
         Finally
             Directory.Delete(web, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreachableServerShowsErrorAndUpdateLeavesTheLocalList()
+        Dim shipped As String = File.ReadAllText(LocalProviders)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & FreePort())
+        Assert.Equal(New Object() {"1.0.0.0", "Error", True, "1.0.0.0", "Error", True}, CheckForUpdates(Sub(f) f.cmdUpdateSMSProviders.PerformClick()))
+        Assert.Equal(shipped, File.ReadAllText(LocalProviders))
     End Sub
 
     <Fact>
