@@ -58,13 +58,13 @@ Public Class frmEmailServerSetup
     End Sub
 
     Private Sub frmEmailSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Setting SelectedItem raises SelectedValueChanged, which fills in that provider's preset
+        ' server, port and SSL. The stored values are read after this line so they win.
+        cbEmailProvider.SelectedItem = My.Settings.EmailProvider
         tbServerAddress.Text = My.Settings.SMTPServerAddress
         tbServerPort.Text = My.Settings.SMTPPort
         tbFromAddress.Text = My.Settings.EmailFromAddress
         tbUserName.Text = My.Settings.EMailUserName
-        ' Setting SelectedItem raises SelectedValueChanged, which fills in that provider's preset
-        ' server, port and SSL. SSL is read after this line so the stored flag wins.
-        cbEmailProvider.SelectedItem = My.Settings.EmailProvider
         cbUseSSL.Checked = My.Settings.SSLFlag
     End Sub
 

@@ -13,7 +13,7 @@ Public Class EmailTests
         My.Settings.SMTPPort = 2525
         My.Settings.EmailFromAddress = "station@example.com"
         My.Settings.EMailUserName = "station"
-        My.Settings.EmailProvider = "Custom"
+        My.Settings.EmailProvider = "AOL"
         My.Settings.SSLFlag = True
         My.Settings.EmailPassword = "secret"
         Dim shown As Object() = Nothing, preset As Object() = Nothing, custom As String = Nothing
@@ -32,7 +32,7 @@ Public Class EmailTests
                                                 f.tbServerAddress.Text = "cancelled.example.org"
                                                 f.Cancel_Button.PerformClick()
                                             End Sub)
-        Assert.Equal(New Object() {"mail.example.com", "2525", "station@example.com", "station", "Custom", True}, shown)
+        Assert.Equal(New Object() {"mail.example.com", "2525", "station@example.com", "station", "AOL", True}, shown)
         Assert.Equal(New Object() {"smtp.mail.yahoo.com", "25", False}, preset)
         Assert.Equal("smtp.example.org", custom)
         My.Settings.Reload()
@@ -77,20 +77,21 @@ Public Class EmailTests
     End Sub
 
     <Fact>
-    Public Sub TestEmailWithNoServerShowsTheErrorStatus()
+    Public Sub TestEmailWithNoServerOrAMistypedAddressShowsTheErrorStatus()
         My.Settings.SMTPServerAddress = "127.0.0.1"
         My.Settings.SMTPPort = FreePort()
         My.Settings.EmailFromAddress = "station@example.com"
-        Dim boxes As Integer, status As String = Nothing
+        Dim results As New List(Of Object)
         FromOptions(Of frmEmailServerSetup)(Function(o) o.cmdEmailServerSetup,
                                             Sub(f)
-                                                f.tbEmailToAddress.Text = "chief@example.com"
-                                                boxes = MessageBoxes(AddressOf f.cmdTestEmail.PerformClick)
-                                                status = f.lbStatus.Text
+                                                For Each address As String In {"chief@example.com", "chief.example.com"}
+                                                    f.tbEmailToAddress.Text = address
+                                                    results.Add(MessageBoxes(AddressOf f.cmdTestEmail.PerformClick))
+                                                    results.Add(f.lbStatus.Text)
+                                                Next
                                                 f.Cancel_Button.PerformClick()
                                             End Sub)
-        Assert.Equal(1, boxes)
-        Assert.Equal("Error - Sending Email - Please Check Even Log", status)
+        Assert.Equal(New Object() {1, "Error - Sending Email - Please Check Even Log", 1, "Error - Sending Email - Please Check Even Log"}, results)
     End Sub
 
     <Fact>
