@@ -3,7 +3,7 @@ Public Class frmOptions
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         My.Settings.Repeats = Convert.ToInt32(nudRepeats.Value)
-        My.Settings.WaveFile = cbWaveFile.SelectedItem.ToString
+        If cbWaveFile.SelectedItem IsNot Nothing Then My.Settings.WaveFile = cbWaveFile.SelectedItem.ToString
         My.Settings.EnabledSound = cbEnableSound.Checked
         My.Settings.EnableEmail = cbEnableEmail.Checked
         My.Settings.EnableReplay1 = cbEnableRelay1.Checked
@@ -26,19 +26,23 @@ Public Class frmOptions
         ' Assigning a value outside the control's 1 to 10 range throws, so the stored Repeats must
         ' stay within it.
         nudRepeats.Value = My.Settings.Repeats
-        ' A stored name that is not in the list leaves the combo with no selection.
+        ' A stored name that is not in the list leaves the combo with no selection; OK then keeps it.
         cbWaveFile.SelectedItem = My.Settings.WaveFile
-        ' LoadSettings sets the checkboxes, but CheckedChanged fires only when the value actually
-        ' changes. The lines below set the dependent controls directly so they are right even when
-        ' a stored flag equals the designer default.
         LoadSettings()
+        cbEnableSound.Checked = My.Settings.EnabledSound
+        cbEnableEmail.Checked = My.Settings.EnableEmail
+        cbEnableRelay1.Checked = My.Settings.EnableReplay1
+        cbEnableRelay2.Checked = My.Settings.eNableReplay2
+        ' CheckedChanged fires only when the value actually changes. The lines below set the
+        ' dependent controls directly so they are right even when a stored flag equals the
+        ' designer default.
         cmdEmailServerSetup.Enabled = cbEnableEmail.Checked
         cmdRecipients.Enabled = cbEnableEmail.Checked
         gbRepeats.Enabled = cbEnableSound.Checked
         gbWaveFile.Enabled = cbEnableSound.Checked
     End Sub
     Private Sub cmdPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPlay.Click
-        Sound.PlayWaveFile("Waves\" & cbWaveFile.SelectedItem.ToString)
+        If cbWaveFile.SelectedItem IsNot Nothing Then Sound.PlayWaveFile("Waves\" & cbWaveFile.SelectedItem.ToString)
     End Sub
 
     Private Sub cmdEnable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEnable.Click
@@ -57,10 +61,6 @@ Public Class frmOptions
             cmdEnable.Enabled = True
             cmdDisable.Enabled = False
         End If
-        cbEnableSound.Checked = My.Settings.EnabledSound
-        cbEnableEmail.Checked = My.Settings.EnableEmail
-        cbEnableRelay1.Checked = My.Settings.EnableReplay1
-        cbEnableRelay2.Checked = My.Settings.eNableReplay2
 
 
     End Sub

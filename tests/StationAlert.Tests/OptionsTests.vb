@@ -68,17 +68,31 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
-    Public Sub AutoStartupEnableAndDisableWriteTheRunKey()
+    Public Sub AStoredSoundNotInTheListIsKeptAndPlayWithNoSelectionDoesNothing()
+        My.Settings.WaveFile = "retired.wav"
+        Using options As New frmOptions
+            options.Show()
+            options.cmdPlay.PerformClick()
+            options.nudRepeats.Value = 3
+            options.OK_Button.PerformClick()
+        End Using
+        My.Settings.Reload()
+        Assert.Equal(New Object() {3, "retired.wav"}, {My.Settings.Repeats, My.Settings.WaveFile})
+    End Sub
+
+    <Fact>
+    Public Sub AutoStartupEnableAndDisableWriteTheRunKeyAndKeepTheUnsavedChoices()
         ' Windows has this key; Mono's own registry store starts without it.
         Registry.CurrentUser.CreateSubKey(RunKey).Close()
         Using options As New frmOptions
             options.Show()
+            options.cbEnableSound.Checked = False
             options.cmdEnable.PerformClick()
             Assert.Equal(Chr(34) & ProgramFolder & "\StationAlert.exe" & Chr(34), Registry.CurrentUser.OpenSubKey(RunKey).GetValue("StationAlert"))
-            Assert.Equal({True, False, True}, {My.Settings.Startup, options.cmdEnable.Enabled, options.cmdDisable.Enabled})
+            Assert.Equal({True, False, True, False}, {My.Settings.Startup, options.cmdEnable.Enabled, options.cmdDisable.Enabled, options.cbEnableSound.Checked})
             options.cmdDisable.PerformClick()
             Assert.Null(Registry.CurrentUser.OpenSubKey(RunKey).GetValue("StationAlert"))
-            Assert.Equal({False, True, False}, {My.Settings.Startup, options.cmdEnable.Enabled, options.cmdDisable.Enabled})
+            Assert.Equal({False, True, False, False}, {My.Settings.Startup, options.cmdEnable.Enabled, options.cmdDisable.Enabled, options.cbEnableSound.Checked})
         End Using
     End Sub
 
