@@ -52,7 +52,8 @@ Public Class frmWebUpdate
         If Version.TryParse(first, firstVersion) AndAlso Version.TryParse(second, secondVersion) Then
             Return firstVersion.CompareTo(secondVersion)
         End If
-        Return String.CompareOrdinal(first, second)
+        ' A version that can't be read, such as "Error", offers no update.
+        Return 1
     End Function
 
     Private Function CheckXLMForUpdates(ByVal XMLLocation As String)

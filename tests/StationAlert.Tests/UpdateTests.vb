@@ -47,10 +47,16 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub AnUnreachableServerShowsErrorAndUpdateLeavesTheLocalList()
+    Public Sub AnUnreachableServerShowsErrorWithTheButtonsOffAndUpdateLeavesTheLocalList()
         Dim shipped As String = File.ReadAllText(LocalProviders)
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & FreePort())
-        Assert.Equal(New Object() {"1.0.0.0", "Error", True, "1.0.0.0", "Error", True}, CheckForUpdates(Sub(f) f.cmdUpdateSMSProviders.PerformClick()))
+        Dim unreachable As New Net.WebProxy("http://127.0.0.1:" & FreePort())
+        Net.WebRequest.DefaultWebProxy = unreachable
+        Assert.Equal(New Object() {"1.0.0.0", "Error", False, "1.0.0.0", "Error", False}, CheckForUpdates())
+        ' The server is gone by the time Update is pressed.
+        WithUpdateServer(NewerWeb, Sub() CheckForUpdates(Sub(f)
+                                                              Net.WebRequest.DefaultWebProxy = unreachable
+                                                              f.cmdUpdateSMSProviders.PerformClick()
+                                                          End Sub))
         Assert.Equal(shipped, File.ReadAllText(LocalProviders))
     End Sub
 
