@@ -16,18 +16,20 @@ Module RegWork
 
             If InstallToLocalMachine Then
                 Dim rkHKLM As RegistryKey = Registry.LocalMachine
-                Dim rkApp As RegistryKey = rkHKLM.OpenSubKey _
+                Using rkApp As RegistryKey = rkHKLM.OpenSubKey _
                     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
-                ' Passing False means a missing value is not an error, so uninstalling twice still
-                ' returns True.
-                rkApp.DeleteValue(AppName, False)
-                Return True
+                    ' Passing False means a missing value is not an error, so uninstalling twice still
+                    ' returns True.
+                    rkApp.DeleteValue(AppName, False)
+                    Return True
+                End Using
             Else
                 Dim rkHKLM As RegistryKey = Registry.CurrentUser
-                Dim rkApp As RegistryKey = rkHKLM.OpenSubKey _
+                Using rkApp As RegistryKey = rkHKLM.OpenSubKey _
                     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
-                rkApp.DeleteValue(AppName, False)
-                Return True
+                    rkApp.DeleteValue(AppName, False)
+                    Return True
+                End Using
             End If
         Catch ex As Exception
             ' Any failure only returns False; the exception itself is discarded.
@@ -47,16 +49,18 @@ Module RegWork
                 Dim rkHKLM As RegistryKey = Registry.LocalMachine
                 ' Writing under LocalMachine needs administrator rights; a denied or missing key
                 ' ends in the Catch and returns False.
-                Dim rkApp As RegistryKey = rkHKLM.OpenSubKey _
+                Using rkApp As RegistryKey = rkHKLM.OpenSubKey _
                     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
-                rkApp.SetValue(AppName, AppPath, RegistryValueKind.String)
-                Return True
+                    rkApp.SetValue(AppName, AppPath, RegistryValueKind.String)
+                    Return True
+                End Using
             Else
                 Dim rkHKLM As RegistryKey = Registry.CurrentUser
-                Dim rkApp As RegistryKey = rkHKLM.OpenSubKey _
+                Using rkApp As RegistryKey = rkHKLM.OpenSubKey _
                     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
-                rkApp.SetValue(AppName, AppPath, RegistryValueKind.String)
-                Return True
+                    rkApp.SetValue(AppName, AppPath, RegistryValueKind.String)
+                    Return True
+                End Using
             End If
         Catch ex As Exception
             Return False
