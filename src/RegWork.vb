@@ -24,8 +24,8 @@ Module RegWork
                     Return True
                 End Using
             Else
-                Dim rkHKLM As RegistryKey = Registry.CurrentUser
-                Using rkApp As RegistryKey = rkHKLM.OpenSubKey _
+                Dim rkHKCU As RegistryKey = Registry.CurrentUser
+                Using rkApp As RegistryKey = rkHKCU.OpenSubKey _
                     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                     rkApp.DeleteValue(AppName, False)
                     Return True
@@ -42,7 +42,7 @@ Module RegWork
     Public Function StartUpInstall(ByVal AppName As String, ByVal AppPath As String, ByVal InstallToLocalMachine As Boolean) As Boolean
 
         ' Quoting keeps a path with spaces read as one command when Windows runs it at logon.
-        AppPath = Chr(34) & AppPath & Chr(34)
+        AppPath = ControlChars.Quote & AppPath & ControlChars.Quote
         Try
 
             If InstallToLocalMachine Then
@@ -55,8 +55,8 @@ Module RegWork
                     Return True
                 End Using
             Else
-                Dim rkHKLM As RegistryKey = Registry.CurrentUser
-                Using rkApp As RegistryKey = rkHKLM.OpenSubKey _
+                Dim rkHKCU As RegistryKey = Registry.CurrentUser
+                Using rkApp As RegistryKey = rkHKCU.OpenSubKey _
                     ("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", RegistryKeyPermissionCheck.ReadWriteSubTree, System.Security.AccessControl.RegistryRights.SetValue)
                     rkApp.SetValue(AppName, AppPath, RegistryValueKind.String)
                     Return True
