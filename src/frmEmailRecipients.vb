@@ -23,10 +23,10 @@ Public Class frmEmailRecipients
         ' Entries are stored as one colon-separated string. Empty pieces, such as the one after
         ' the trailing colon, are skipped.
         Dim EmailPhoneForWork() As Object = Split(My.Settings.EmailToAddress, ":")
-        Dim PasswordObjects As Object
-        For Each PasswordObjects In EmailPhoneForWork
-            If PasswordObjects <> "" Then
-                lbEmailRecipients.Items.Add(PasswordObjects)
+        Dim Recipient As Object
+        For Each Recipient In EmailPhoneForWork
+            If Recipient <> "" Then
+                lbEmailRecipients.Items.Add(Recipient)
             End If
         Next
 
@@ -34,11 +34,11 @@ Public Class frmEmailRecipients
 
     Private Sub SaveEmailSMS()
         Dim lbitem As Object
-        Dim smlistofleads As String = ""
+        Dim RecipientList As String = ""
         For Each lbitem In lbEmailRecipients.Items
-            smlistofleads = smlistofleads & lbitem & ":"
+            RecipientList = RecipientList & lbitem & ":"
         Next
-        My.Settings.EmailToAddress = smlistofleads
+        My.Settings.EmailToAddress = RecipientList
     End Sub
 
     Private Sub cmdRemoveSelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemoveSelected.Click
@@ -86,7 +86,7 @@ Public Class frmEmailRecipients
         Try
             ' The number and the provider's Value are joined with nothing between them. Late-bound
             ' .Value works only because the combo holds nothing but ValueDescriptionPair items.
-            lbEmailRecipients.Items.Add(tbPhoneNumbers.Text.ToString & (Trim(cbSMSProviders.SelectedItem.Value)).TrimStart())
+            lbEmailRecipients.Items.Add(tbPhoneNumbers.Text & (Trim(cbSMSProviders.SelectedItem.Value)).TrimStart())
             tbPhoneNumbers.Text = ""
         Catch ex As Exception
             MsgBox("Error: Please Check you Event Log")
