@@ -27,10 +27,10 @@ Module Funtions
                 ' missing "versions" root throws and ends the same way.
                 For Each node As XmlNode In XmlDoc.Item("versions")
                     If node.Name = VersionsType Then
-                        Dim mainv As Single = CSng(Val(node.Item("main").InnerXml))
-                        Dim subv As Single = CSng(Val(node.Item("secondary").InnerXml))
-                        Dim buildv As Single = CSng(Val(node.Item("build").InnerXml))
-                        Dim revisionv As Single = CSng(Val(node.Item("revision").InnerXml))
+                        Dim mainv As Single = Val(node.Item("main").InnerXml)
+                        Dim subv As Single = Val(node.Item("secondary").InnerXml)
+                        Dim buildv As Single = Val(node.Item("build").InnerXml)
+                        Dim revisionv As Single = Val(node.Item("revision").InnerXml)
                         Return mainv & "." & subv & "." & buildv & "." & revisionv
                     End If
                 Next

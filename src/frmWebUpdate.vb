@@ -73,14 +73,12 @@ Public Class frmWebUpdate
                         Dim secondary As Single
                         Dim build As Single
                         Dim revision As Single
-                        Dim strVerison As String
 
                         main = Val(node("main").InnerXml)
                         secondary = Val(node("secondary").InnerXml)
                         build = Val(node("build").InnerXml)
                         revision = Val(node("revision").InnerXml)
-                        strVerison = main & "." & secondary & "." & build & "." & revision
-                        Return strVerison
+                        Return main & "." & secondary & "." & build & "." & revision
                 End Select
             Next
 
